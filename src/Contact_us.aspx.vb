@@ -6,9 +6,6 @@ Public Class Contact_us
     Inherits System.Web.UI.Page
 
     Protected Sub btnOrder_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOrder.Click
-        Dim request As System.Web.Mail.MailMessage = New System.Web.Mail.MailMessage()
-        Dim request1 As System.Web.Mail.MailMessage = New System.Web.Mail.MailMessage()
-
         Dim g As New gGlobal
 
         ' Each field is HTML-encoded before it goes into the HTML body, so typed markup shows as
