@@ -18,7 +18,7 @@
 <p><label for="txtPin">Pin</label> <asp:TextBox ID="txtPin" runat="server" /></p>
 <p><label for="txtContact">Phone</label> <asp:TextBox ID="txtContact" runat="server" /></p>
 <p><label for="txtFax">Fax</label> <asp:TextBox ID="txtFax" runat="server" /></p>
-<p><label for="TextBox2">Feedback</label><br /><asp:TextBox ID="TextBox2" runat="server" TextMode="MultiLine" Rows="5" Columns="40" /></p>
+<p><label for="txtFeedback">Feedback</label><br /><asp:TextBox ID="txtFeedback" runat="server" TextMode="MultiLine" Rows="5" Columns="40" /></p>
 <p><asp:Button ID="btnOrder" runat="server" Text="Send" /></p>
 <p><a href="default.aspx">Home</a></p>
 </form>

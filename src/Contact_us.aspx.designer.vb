@@ -122,13 +122,13 @@ Partial Public Class Contact_us
     Protected WithEvents txtFax As Global.System.Web.UI.WebControls.TextBox
 
     '''<summary>
-    '''TextBox2 control.
+    '''txtFeedback control.
     '''</summary>
     '''<remarks>
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents TextBox2 As Global.System.Web.UI.WebControls.TextBox
+    Protected WithEvents txtFeedback As Global.System.Web.UI.WebControls.TextBox
 
     '''<summary>
     '''btnOrder control.

@@ -46,7 +46,7 @@ Public Class SiteTests
         Dim mailDir As String = Environment.GetEnvironmentVariable("MAIL_DIR")
         Dim before As String() = Directory.GetFiles(mailDir)
         Dim page As String = Read("Contact_us.aspx")
-        Dim form As String = Hidden(page, "__VIEWSTATE") & "&" & Hidden(page, "__EVENTVALIDATION") & "&btnOrder=Send&TextBox2=" & Uri.EscapeDataString("Line one" & vbCrLf & "Ann & Co")
+        Dim form As String = Hidden(page, "__VIEWSTATE") & "&" & Hidden(page, "__EVENTVALIDATION") & "&btnOrder=Send&txtFeedback=" & Uri.EscapeDataString("Line one" & vbCrLf & "Ann & Co")
         For Each field As String In Fields
             form &= "&" & field & "=" & Uri.EscapeDataString(field & " & O'Neil")
         Next
